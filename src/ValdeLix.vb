@@ -631,7 +631,7 @@ Public Class ValdeLix
 
       ' Determine Advanced Technology Improvements
 
-      b20 = c86
+      b20 = e86
 
       d15 = d13 * (1 - d14)
       e15 = e13 * (1 - e14)
