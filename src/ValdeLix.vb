@@ -1085,6 +1085,8 @@ Public Class ValdeLix
          l67 = 1
       Else
          l67 = 0
+         ' A plug-in share needs the P2 hybrid that choosing it checks, so it goes with it.
+         PlugInSelect.SelectedItem = "0%"
       End If
 
       P2HybridCalc()

@@ -204,6 +204,8 @@ Public Class FormTests
             Find(Of ComboBox)(form, "PlugInSelect").SelectedItem = "50%"
             Assert.True(Box(form, "P2Hybrid").Checked)
             Assert.True(form.m29 < hybridEmission)
+            Box(form, "StartStop").Checked = True
+            Assert.Equal("Carbon Dioxide Reduction = 2.8%", Reduction(form))
         End Using
     End Sub
 
