@@ -211,7 +211,7 @@ Public Class ValdeLix
    Public co2red As Single = 0
 
 
-   Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+   Private Sub ValdeLix_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
       Me.Text = "IXDEZO Lumped Parameter Model MTE Version 3.10 "
@@ -288,7 +288,7 @@ Public Class ValdeLix
    ''' KeyPreview is set on the form, so this handler sees keys even when a child control has focus.
    ''' Alt+F11 shows InfoBox1 until F11 or F12 is released.
    ''' </summary>
-   Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+   Private Sub ValdeLix_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
       If e.KeyCode = Keys.F11 Then
          If e.Alt = True Then
@@ -299,7 +299,7 @@ Public Class ValdeLix
 
    End Sub
 
-   Private Sub Form1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+   Private Sub ValdeLix_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
       If e.KeyCode = Keys.F11 Then
          InfoBox1.Text = ""
@@ -787,7 +787,7 @@ Public Class ValdeLix
 
    End Sub
 
-   Private Sub EngineFrictionSelection_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EngineFrictionSelect.SelectedValueChanged
+   Private Sub EngineFrictionSelect_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EngineFrictionSelect.SelectedValueChanged
 
       If EngineFrictionSelect.SelectedItem = "None" Then
          k36 = 0
@@ -834,7 +834,7 @@ Public Class ValdeLix
    ''' Re-enabling first means only the ATK2 and Miller branches leave the direct-injection boxes
    ''' locked; any other choice unlocks them.
    ''' </summary>
-   Private Sub DownsizeSelect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdvancedGas.SelectedIndexChanged
+   Private Sub AdvancedGas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdvancedGas.SelectedIndexChanged
 
       StoichiometricGasDirectInjection.Enabled = True
       SGDIEGR.Enabled = True
@@ -1552,7 +1552,7 @@ Public Class ValdeLix
 
    End Sub
 
-   Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwoValveToFourValve.CheckedChanged
+   Private Sub TwoValveToFourValve_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwoValveToFourValve.CheckedChanged
 
       Calculate_Result()
 
